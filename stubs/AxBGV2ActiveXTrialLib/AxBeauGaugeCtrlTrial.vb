@@ -9,7 +9,7 @@ Public Class AxBeauGaugeCtrlTrial
     Friend ReadOnly DateTimes As New Dictionary(Of String, String)
 
     Public Sub New()
-        SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
+        SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer, True)
     End Sub
 
     ' The original control's saved design; the stand-in keeps it and draws nothing from it.
